@@ -1,0 +1,61 @@
+Partial Class BlocksAndTiles
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button609 As System.Windows.Forms.Button
+    Friend WithEvents Button608 As System.Windows.Forms.Button
+    Friend WithEvents Button607 As System.Windows.Forms.Button
+    Friend WithEvents Button606 As System.Windows.Forms.Button
+    Friend WithEvents Button605 As System.Windows.Forms.Button
+    Friend WithEvents smw_special As System.Windows.Forms.GroupBox
+    Friend WithEvents Button619 As System.Windows.Forms.Button
+    Friend WithEvents Button618 As System.Windows.Forms.Button
+    Friend WithEvents Button617 As System.Windows.Forms.Button
+    Friend WithEvents Button616 As System.Windows.Forms.Button
+    Friend WithEvents Button615 As System.Windows.Forms.Button
+    Friend WithEvents Button614 As System.Windows.Forms.Button
+    Friend WithEvents Button613 As System.Windows.Forms.Button
+    Friend WithEvents Button612 As System.Windows.Forms.Button
+    Friend WithEvents smw_hurts As System.Windows.Forms.GroupBox
+    Friend WithEvents Button626 As System.Windows.Forms.Button
+    Friend WithEvents Button625 As System.Windows.Forms.Button
+    Friend WithEvents Button624 As System.Windows.Forms.Button
+    Friend WithEvents Button623 As System.Windows.Forms.Button
+    Friend WithEvents Button622 As System.Windows.Forms.Button
+    Friend WithEvents Button621 As System.Windows.Forms.Button
+    Friend WithEvents Button620 As System.Windows.Forms.Button
+    Friend WithEvents misc_tileset As System.Windows.Forms.GroupBox
+    Friend WithEvents misc_zelda As System.Windows.Forms.GroupBox
+    Friend WithEvents Button632 As System.Windows.Forms.Button
+    Friend WithEvents Button631 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button630 As System.Windows.Forms.Button
+    Friend WithEvents Button629 As System.Windows.Forms.Button
+    Friend WithEvents Button628 As System.Windows.Forms.Button
+    Friend WithEvents Button627 As System.Windows.Forms.Button
+    Friend WithEvents misc_metroidA As System.Windows.Forms.GroupBox
+    Friend WithEvents Button665 As System.Windows.Forms.Button
+    Friend WithEvents Button664 As System.Windows.Forms.Button
+    Friend WithEvents Button663 As System.Windows.Forms.Button
+    Friend WithEvents Button662 As System.Windows.Forms.Button
+    Friend WithEvents Button661 As System.Windows.Forms.Button
+    Friend WithEvents Button660 As System.Windows.Forms.Button
+    Friend WithEvents Button659 As System.Windows.Forms.Button
+    Friend WithEvents Button658 As System.Windows.Forms.Button
+    Friend WithEvents Button657 As System.Windows.Forms.Button
+    Friend WithEvents Button656 As System.Windows.Forms.Button
+    Friend WithEvents Button655 As System.Windows.Forms.Button
+    Friend WithEvents Button654 As System.Windows.Forms.Button
+    Friend WithEvents Button653 As System.Windows.Forms.Button
+    Friend WithEvents Button652 As System.Windows.Forms.Button
+    Friend WithEvents Button651 As System.Windows.Forms.Button
+    Friend WithEvents Button650 As System.Windows.Forms.Button
+    Friend WithEvents Button649 As System.Windows.Forms.Button
+    Friend WithEvents Button648 As System.Windows.Forms.Button
+    Friend WithEvents Button647 As System.Windows.Forms.Button
+    Friend WithEvents Button646 As System.Windows.Forms.Button
+    Friend WithEvents Button645 As System.Windows.Forms.Button
+    Friend WithEvents Button644 As System.Windows.Forms.Button
+    Friend WithEvents Button643 As System.Windows.Forms.Button
+    Friend WithEvents Button642 As System.Windows.Forms.Button
+
+End Class

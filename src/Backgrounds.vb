@@ -40,8 +40,8 @@ Public Class Backgrounds
         BGOH = 32
         gfxWidth = 32
         gfxHeight = 32
-        ' TotalFrames is not reset next to Animated and FrameSpeed. An animated case that sets no
-        ' frame count, such as Case 100, keeps whatever count the previously selected object left.
+        ' TotalFrames is not reset next to Animated and FrameSpeed, so a still object keeps the
+        ' previous count. Every animated case sets its own.
         Animated = False
         FrameSpeed = 0
         ' There is no Case Else. A SelectedBGO outside 1 to 188 loads nothing and leaves both
@@ -1621,14 +1621,14 @@ Public Class Backgrounds
                 data.Dispose()
                 data2.Close()
                 data2.Dispose()
-            ' Case 100 sets Animated and FrameSpeed 2 but no TotalFrames. The frame count is
-            ' whatever an earlier call left, or 0 if no earlier call set it. Its size is 96 by 32.
+            ' Case 100 is 96 by 32, with 4 frames and FrameSpeed 2.
             Case 100
                 Dim pth As String = "C:\VSMBX\graphics\background\background-19.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-19m.gif"
                 gfxWidth = 96
                 BGOW = 96
                 Animated = True
+                TotalFrames = 4
                 FrameSpeed = 2
                 Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
                 Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)

@@ -26,6 +26,19 @@ Public Class BackgroundTests
     End Sub
 
     <Fact>
+    Sub Object100HasItsOwnFrameCountWhateverWasPickedBefore()
+        MakeGif("background/background-159.gif", 1, 1)
+        MakeGif("background/background-159m.gif", 1, 1)
+        MakeGif("background/background-19.gif", 1, 1)
+        MakeGif("background/background-19m.gif", 1, 1)
+        ' Object 79 has 8 frames.
+        Main.NumericUpDown1.Value = 79
+        Main.NumericUpDown1.Value = 100
+        Assert.True(Backgrounds.Animated)
+        Assert.Equal(4, Backgrounds.TotalFrames)
+    End Sub
+
+    <Fact>
     Sub AMissingSpriteThrowsAndKeepsTheBrushes()
         MakeGif("background/background-7.gif", 5, 3)
         MakeGif("background/background-7m.gif", 4, 2)

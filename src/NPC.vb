@@ -1823,26 +1823,26 @@ Public Class NPC
     ''' </summary>
     Public Shared Sub LoadStream(ByVal StreamPath As String, ByVal StreamPath2 As String)
         ' FileMode.Open throws if the file does not exist, and nothing in this method catches it.
-        Dim S As New System.IO.FileStream(StreamPath, IO.FileMode.Open)
-        ' Throws ArgumentException if the file is not an image GDI+ can read.
-        Dim Imag As Image = Image.FromStream(S)
-        bmp = New Bitmap(Imag)
-        ' Every pure black pixel becomes transparent, so sprite art cannot show pure black as a
-        ' visible colour.
-        bmp.MakeTransparent(Color.Black)
-        S.Close()
-        S.Dispose()
+        Using S As New System.IO.FileStream(StreamPath, IO.FileMode.Open, IO.FileAccess.Read)
+            ' Throws ArgumentException if the file is not an image GDI+ can read.
+            Using Imag As Image = Image.FromStream(S)
+                bmp = New Bitmap(Imag)
+            End Using
+            ' Every pure black pixel becomes transparent, so sprite art cannot show pure black as a
+            ' visible colour.
+            bmp.MakeTransparent(Color.Black)
+        End Using
 
         ' Opened only after the sprite stream is closed, so at most one file is held open at a
         ' time.
-        Dim S2 As New System.IO.FileStream(StreamPath2, IO.FileMode.Open)
-        Imag = Image.FromStream(S2)
-        mask = New Bitmap(Imag)
-        ' The mask uses the opposite key from the sprite: white becomes transparent and all other
-        ' pixels stay.
-        mask.MakeTransparent(Color.White)
-        S2.Close()
-        S2.Dispose()
+        Using S2 As New System.IO.FileStream(StreamPath2, IO.FileMode.Open, IO.FileAccess.Read)
+            Using Imag As Image = Image.FromStream(S2)
+                mask = New Bitmap(Imag)
+            End Using
+            ' The mask uses the opposite key from the sprite: white becomes transparent and all
+            ' other pixels stay.
+            mask.MakeTransparent(Color.White)
+        End Using
 
     End Sub
 

@@ -1449,7 +1449,7 @@ Public Class NPC
                 path2 = path.Replace(".gif", "m.gif")
                 gfxWidth = 48
                 NPCW = 48
-                gfxWidth = 48
+                gfxHeight = 48
                 NPCH = 48
             Case 210
                 path = "C:\VSMBX\graphics\npc\npc-192.gif"

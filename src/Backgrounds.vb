@@ -62,11 +62,11 @@ Public Class Backgrounds
                 ' the exception leaves GetBGO at this point. The size and animation fields have
                 ' already changed, but the brushes are not rebuilt, so Form2.TB and Form2.TBm
                 ' still hold the previous object's brushes.
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
                 ' Both streams are opened before either image is decoded. A missing mask file
                 ' therefore throws before any bitmap is built for this selection.
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 ' Image.FromStream throws ArgumentException when the file is not a readable image.
                 ' Like a missing file, that leaves GetBGO with the new size fields and the old
                 ' brushes.
@@ -103,9 +103,9 @@ Public Class Backgrounds
                 gfxHeight = 128
                 BGOH = 128
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -125,9 +125,9 @@ Public Class Backgrounds
                 gfxHeight = 96
                 BGOH = 96
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -146,9 +146,9 @@ Public Class Backgrounds
                 gfxHeight = 130
                 BGOH = 130
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -167,9 +167,9 @@ Public Class Backgrounds
                 gfxHeight = 98
                 BGOH = 98
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -188,9 +188,9 @@ Public Class Backgrounds
                 gfxHeight = 36
                 BGOH = 36
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -209,9 +209,9 @@ Public Class Backgrounds
                 gfxHeight = 128
                 BGOH = 128
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -230,9 +230,9 @@ Public Class Backgrounds
                 gfxHeight = 256
                 BGOH = 256
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -252,9 +252,9 @@ Public Class Backgrounds
                 gfxHeight = 34
                 BGOH = 34
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -274,9 +274,9 @@ Public Class Backgrounds
                 gfxHeight = 34
                 BGOH = 34
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -296,9 +296,9 @@ Public Class Backgrounds
                 gfxHeight = 194
                 BGOH = 194
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -320,7 +320,7 @@ Public Class Backgrounds
                 gfxHeight = 96
                 BGOH = 96
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -332,7 +332,7 @@ Public Class Backgrounds
                 gfxHeight = 64
                 BGOH = 64
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -344,7 +344,7 @@ Public Class Backgrounds
                 gfxHeight = 128
                 BGOH = 128
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -356,7 +356,7 @@ Public Class Backgrounds
                 gfxHeight = 64
                 BGOH = 64
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -368,7 +368,7 @@ Public Class Backgrounds
                 gfxHeight = 128
                 BGOH = 128
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -378,7 +378,7 @@ Public Class Backgrounds
             Case 17
                 Dim pth As String = "C:\VSMBX\graphics\background\background-79.gif"
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -395,7 +395,7 @@ Public Class Backgrounds
                 BGOH = 96
                 ' This one-line declaration, used from here on, opens the stream exactly as the
                 ' two-line form above does.
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 bgoa.MakeTransparent(Color.Black)
@@ -407,7 +407,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-82.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 bgoa.MakeTransparent(Color.Black)
@@ -419,7 +419,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-172.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -431,9 +431,9 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
                 Dim data As IO.FileStream
-                data = New IO.FileStream(pth, IO.FileMode.Open)
+                data = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim data2 As IO.FileStream
-                data2 = New IO.FileStream(pth2, IO.FileMode.Open)
+                data2 = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -447,14 +447,14 @@ Public Class Backgrounds
             ' Cases 22 and 23 are static 32x32 sprites without a mask or a transparency key.
             Case 22
                 Dim pth As String = "C:\VSMBX\graphics\background\background-165.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
                 data.Dispose()
             Case 23
                 Dim pth As String = "C:\VSMBX\graphics\background\background-83.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -464,7 +464,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-66.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -475,8 +475,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-171m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -491,8 +491,8 @@ Public Class Backgrounds
             Case 26
                 Dim pth As String = "C:\VSMBX\graphics\background\background-89.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-89m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -507,8 +507,8 @@ Public Class Backgrounds
             Case 27
                 Dim pth As String = "C:\VSMBX\graphics\background\background-94.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-94m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -523,8 +523,8 @@ Public Class Backgrounds
             Case 28
                 Dim pth As String = "C:\VSMBX\graphics\background\background-46.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-46m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -539,8 +539,8 @@ Public Class Backgrounds
             Case 29
                 Dim pth As String = "C:\VSMBX\graphics\background\background-93.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-93m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -563,8 +563,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -579,8 +579,8 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-37.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-37m.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -599,8 +599,8 @@ Public Class Backgrounds
                 gfxWidth = 64
                 BGOW = 64
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -615,7 +615,7 @@ Public Class Backgrounds
             ' Case 33 is a maskless static 32x32 sprite without a transparency key.
             Case 33
                 Dim pth As String = "C:\VSMBX\graphics\background\background-91.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -624,8 +624,8 @@ Public Class Backgrounds
             Case 34
                 Dim pth As String = "C:\VSMBX\graphics\background\background-95.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-95m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -640,8 +640,8 @@ Public Class Backgrounds
             Case 35
                 Dim pth As String = "C:\VSMBX\graphics\background\background-45.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-45m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -656,8 +656,8 @@ Public Class Backgrounds
             Case 36
                 Dim pth As String = "C:\VSMBX\graphics\background\background-69.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-69m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -678,8 +678,8 @@ Public Class Backgrounds
                 BGOW = 96
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -698,8 +698,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 132
                 BGOH = 132
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -714,8 +714,8 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-90.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-90m.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -729,8 +729,8 @@ Public Class Backgrounds
             Case 40
                 Dim pth As String = "C:\VSMBX\graphics\background\background-96.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-96m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -744,8 +744,8 @@ Public Class Backgrounds
             Case 41
                 Dim pth As String = "C:\VSMBX\graphics\background\background-97.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-97m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -758,7 +758,7 @@ Public Class Backgrounds
                 data2.Dispose()
             Case 42
                 Dim pth As String = "C:\VSMBX\graphics\background\background-99.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -766,8 +766,8 @@ Public Class Backgrounds
             Case 43
                 Dim pth As String = "C:\VSMBX\graphics\background\background-101.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-101m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -786,8 +786,8 @@ Public Class Backgrounds
                 BGOW = 60
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -802,8 +802,8 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-80.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-80m.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -818,8 +818,8 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-67.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-67m.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -834,8 +834,8 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-81.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-81m.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -849,8 +849,8 @@ Public Class Backgrounds
             Case 48
                 Dim pth As String = "C:\VSMBX\graphics\background\background-106.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-106m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -864,8 +864,8 @@ Public Class Backgrounds
             Case 49
                 Dim pth As String = "C:\VSMBX\graphics\background\background-102.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-102m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -879,8 +879,8 @@ Public Class Backgrounds
             Case 50
                 Dim pth As String = "C:\VSMBX\graphics\background\background-162.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-162m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -897,7 +897,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-188.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -906,7 +906,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-187.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -915,7 +915,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-189.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -924,7 +924,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-190.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -937,7 +937,7 @@ Public Class Backgrounds
                 BGOW = 128
                 gfxHeight = 128
                 BGOH = 128
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -948,14 +948,14 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
                 data.Dispose()
             Case 57
                 Dim pth As String = "C:\VSMBX\graphics\background\background-61.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -969,8 +969,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -988,8 +988,8 @@ Public Class Backgrounds
                 gfxWidth = 64
                 BGOW = 64
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1008,8 +1008,8 @@ Public Class Backgrounds
                 BGOW = 30
                 gfxHeight = 14
                 BGOH = 14
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1027,8 +1027,8 @@ Public Class Backgrounds
                 BGOW = 56
                 gfxHeight = 56
                 BGOH = 56
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1046,7 +1046,7 @@ Public Class Backgrounds
                 BGOW = 96
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1057,7 +1057,7 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1068,7 +1068,7 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1079,7 +1079,7 @@ Public Class Backgrounds
                 BGOW = 96
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1090,8 +1090,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-100m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1107,7 +1107,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-107.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1115,8 +1115,8 @@ Public Class Backgrounds
             Case 68
                 Dim pth As String = "C:\VSMBX\graphics\background\background-62.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-62m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1130,8 +1130,8 @@ Public Class Backgrounds
             Case 69
                 Dim pth As String = "C:\VSMBX\graphics\background\background-111.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-111m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1145,8 +1145,8 @@ Public Class Backgrounds
             Case 70
                 Dim pth As String = "C:\VSMBX\graphics\background\background-112.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-112m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1160,8 +1160,8 @@ Public Class Backgrounds
             Case 71
                 Dim pth As String = "C:\VSMBX\graphics\background\background-113.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-113m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1175,8 +1175,8 @@ Public Class Backgrounds
             Case 72
                 Dim pth As String = "C:\VSMBX\graphics\background\background-150.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-150m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1190,8 +1190,8 @@ Public Class Backgrounds
             Case 73
                 Dim pth As String = "C:\VSMBX\graphics\background\background-63.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-63m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1205,8 +1205,8 @@ Public Class Backgrounds
             Case 74
                 Dim pth As String = "C:\VSMBX\graphics\background\background-109.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-109m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1220,8 +1220,8 @@ Public Class Backgrounds
             Case 75
                 Dim pth As String = "C:\VSMBX\graphics\background\background-108.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-108m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1238,8 +1238,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-110m.gif"
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1257,8 +1257,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1276,8 +1276,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1295,8 +1295,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 8
                 FrameSpeed = 1
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1313,7 +1313,7 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
                 FrameSpeed = 1
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1323,7 +1323,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-87.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1332,7 +1332,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-88.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1340,8 +1340,8 @@ Public Class Backgrounds
             Case 83
                 Dim pth As String = "C:\VSMBX\graphics\background\background-23.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-23m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1355,8 +1355,8 @@ Public Class Backgrounds
             Case 84
                 Dim pth As String = "C:\VSMBX\graphics\background\background-24.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-24m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1370,8 +1370,8 @@ Public Class Backgrounds
             Case 85
                 Dim pth As String = "C:\VSMBX\graphics\background\background-25.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-25m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1385,8 +1385,8 @@ Public Class Backgrounds
             Case 86
                 Dim pth As String = "C:\VSMBX\graphics\background\background-21.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-21m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1400,8 +1400,8 @@ Public Class Backgrounds
             Case 87
                 Dim pth As String = "C:\VSMBX\graphics\background\background-86.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-86m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1415,8 +1415,8 @@ Public Class Backgrounds
             Case 88
                 Dim pth As String = "C:\VSMBX\graphics\background\background-129.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-129m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1430,8 +1430,8 @@ Public Class Backgrounds
             Case 89
                 Dim pth As String = "C:\VSMBX\graphics\background\background-130.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-130m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1445,8 +1445,8 @@ Public Class Backgrounds
             Case 90
                 Dim pth As String = "C:\VSMBX\graphics\background\background-131.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-131m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1460,7 +1460,7 @@ Public Class Backgrounds
             ' Case 91 is a maskless static 32x32 sprite.
             Case 91
                 Dim pth As String = "C:\VSMBX\graphics\background\background-22.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1477,8 +1477,8 @@ Public Class Backgrounds
                 gfxHeight = 48
                 BGOH = 48
                 FrameSpeed = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1496,8 +1496,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-127m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1513,8 +1513,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-128m.gif"
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1530,8 +1530,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-85m.gif"
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1547,8 +1547,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-84m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1567,8 +1567,8 @@ Public Class Backgrounds
                 BGOW = 188
                 gfxHeight = 160
                 BGOH = 160
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1587,8 +1587,8 @@ Public Class Backgrounds
                 BGOW = 316
                 gfxHeight = 352
                 BGOH = 352
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1609,8 +1609,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
                 FrameSpeed = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1630,8 +1630,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
                 FrameSpeed = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1651,8 +1651,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 4
                 FrameSpeed = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1666,8 +1666,8 @@ Public Class Backgrounds
             Case 102
                 Dim pth As String = "C:\VSMBX\graphics\background\background-147.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-147m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1686,8 +1686,8 @@ Public Class Backgrounds
                 BGOH = 64
                 Animated = True
                 TotalFrames = 8
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1707,8 +1707,8 @@ Public Class Backgrounds
                 Animated = True
                 TotalFrames = 8
                 FrameSpeed = 3
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1723,14 +1723,14 @@ Public Class Backgrounds
             Case 105
                 Dim pth As String = "C:\VSMBX\graphics\background\background-164.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
                 data.Dispose()
             Case 106
                 Dim pth As String = "C:\VSMBX\graphics\background\background-169.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1743,8 +1743,8 @@ Public Class Backgrounds
                 BGOW = 288
                 gfxHeight = 160
                 BGOH = 160
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1762,8 +1762,8 @@ Public Class Backgrounds
                 BGOW = 192
                 gfxHeight = 128
                 BGOH = 128
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1780,8 +1780,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-27m.gif"
                 gfxWidth = 96
                 BGOW = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1797,8 +1797,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-28m.gif"
                 gfxWidth = 128
                 BGOW = 128
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1816,8 +1816,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-49m.gif"
                 BGOH = 64
                 gfxHeight = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1833,8 +1833,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-50m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1850,8 +1850,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-51m.gif"
                 BGOH = 64
                 gfxHeight = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1865,7 +1865,7 @@ Public Class Backgrounds
             ' Cases 114 and 118 are maskless static 32x32 sprites.
             Case 114
                 Dim pth As String = "C:\VSMBX\graphics\background\background-43.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1879,7 +1879,7 @@ Public Class Backgrounds
                 BGOW = 576
                 gfxHeight = 192
                 BGOH = 192
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1890,7 +1890,7 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1902,8 +1902,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1916,7 +1916,7 @@ Public Class Backgrounds
                 data2.Dispose()
             Case 118
                 Dim pth As String = "C:\VSMBX\graphics\background\background-44.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1927,7 +1927,7 @@ Public Class Backgrounds
                 BGOW = 576
                 gfxHeight = 192
                 BGOH = 192
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1938,7 +1938,7 @@ Public Class Backgrounds
                 BGOW = 576
                 gfxHeight = 192
                 BGOH = 192
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -1946,8 +1946,8 @@ Public Class Backgrounds
             Case 121
                 Dim pth As String = "C:\VSMBX\graphics\background\background-74.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-74m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1961,8 +1961,8 @@ Public Class Backgrounds
             Case 122
                 Dim pth As String = "C:\VSMBX\graphics\background\background-73.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-73m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1976,8 +1976,8 @@ Public Class Backgrounds
             Case 123
                 Dim pth As String = "C:\VSMBX\graphics\background\background-72.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-72m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -1991,8 +1991,8 @@ Public Class Backgrounds
             Case 124
                 Dim pth As String = "C:\VSMBX\graphics\background\background-71.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-71m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2009,8 +2009,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-70m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2024,8 +2024,8 @@ Public Class Backgrounds
             Case 126
                 Dim pth As String = "C:\VSMBX\graphics\background\background-178.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-178m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2039,8 +2039,8 @@ Public Class Backgrounds
             Case 127
                 Dim pth As String = "C:\VSMBX\graphics\background\background-179.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-179m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2054,8 +2054,8 @@ Public Class Backgrounds
             Case 128
                 Dim pth As String = "C:\VSMBX\graphics\background\background-180.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-180m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2069,8 +2069,8 @@ Public Class Backgrounds
             Case 129
                 Dim pth As String = "C:\VSMBX\graphics\background\background-174.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-174m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2084,8 +2084,8 @@ Public Class Backgrounds
             Case 130
                 Dim pth As String = "C:\VSMBX\graphics\background\background-175.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-175m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2099,8 +2099,8 @@ Public Class Backgrounds
             Case 131
                 Dim pth As String = "C:\VSMBX\graphics\background\background-181.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-181m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2114,8 +2114,8 @@ Public Class Backgrounds
             Case 132
                 Dim pth As String = "C:\VSMBX\graphics\background\background-182.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-182m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2129,8 +2129,8 @@ Public Class Backgrounds
             Case 133
                 Dim pth As String = "C:\VSMBX\graphics\background\background-183.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-183m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2144,8 +2144,8 @@ Public Class Backgrounds
             Case 134
                 Dim pth As String = "C:\VSMBX\graphics\background\background-176.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-176m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2159,8 +2159,8 @@ Public Class Backgrounds
             Case 135
                 Dim pth As String = "C:\VSMBX\graphics\background\background-177.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-177m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2174,8 +2174,8 @@ Public Class Backgrounds
             Case 136
                 Dim pth As String = "C:\VSMBX\graphics\background\background-184.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-184m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2189,8 +2189,8 @@ Public Class Backgrounds
             Case 137
                 Dim pth As String = "C:\VSMBX\graphics\background\background-185.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-185m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2204,8 +2204,8 @@ Public Class Backgrounds
             Case 138
                 Dim pth As String = "C:\VSMBX\graphics\background\background-186.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-186m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2222,8 +2222,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-54m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2237,7 +2237,7 @@ Public Class Backgrounds
             ' Case 140 is a maskless static 32x32 sprite.
             Case 140
                 Dim pth As String = "C:\VSMBX\graphics\background\background-53.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2248,8 +2248,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-59m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2266,7 +2266,7 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2274,8 +2274,8 @@ Public Class Backgrounds
             Case 143
                 Dim pth As String = "C:\VSMBX\graphics\background\background-58.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-58m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2291,7 +2291,7 @@ Public Class Backgrounds
                 Dim pth As String = "C:\VSMBX\graphics\background\background-52.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2299,8 +2299,8 @@ Public Class Backgrounds
             Case 145
                 Dim pth As String = "C:\VSMBX\graphics\background\background-57.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-57m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2313,7 +2313,7 @@ Public Class Backgrounds
                 data2.Dispose()
             Case 146
                 Dim pth As String = "C:\VSMBX\graphics\background\background-55.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2324,7 +2324,7 @@ Public Class Backgrounds
                 BGOW = 96
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2335,14 +2335,14 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
                 data.Dispose()
             Case 149
                 Dim pth As String = "C:\VSMBX\graphics\background\background-42.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2354,8 +2354,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2369,8 +2369,8 @@ Public Class Backgrounds
             Case 151
                 Dim pth As String = "C:\VSMBX\graphics\background\background-132.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-132m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2384,8 +2384,8 @@ Public Class Backgrounds
             Case 152
                 Dim pth As String = "C:\VSMBX\graphics\background\background-133.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-133m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2402,8 +2402,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-92m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2419,8 +2419,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-105m.gif"
                 gfxHeight = 64
                 BGOH = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2438,7 +2438,7 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2451,8 +2451,8 @@ Public Class Backgrounds
                 BGOW = 64
                 gfxHeight = 96
                 BGOH = 96
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2469,8 +2469,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-136m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2486,8 +2486,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-138m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2501,8 +2501,8 @@ Public Class Backgrounds
             Case 159
                 Dim pth As String = "C:\VSMBX\graphics\background\background-142.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-142m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2516,8 +2516,8 @@ Public Class Backgrounds
             Case 160
                 Dim pth As String = "C:\VSMBX\graphics\background\background-143.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-143m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2533,8 +2533,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-135m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2551,8 +2551,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-137m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2568,8 +2568,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-134m.gif"
                 Animated = True
                 TotalFrames = 4
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2586,14 +2586,14 @@ Public Class Backgrounds
             Case 164
                 Dim pth As String = "C:\VSMBX\graphics\background\background-144.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
                 data.Dispose()
             Case 165
                 Dim pth As String = "C:\VSMBX\graphics\background\background-145.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2601,8 +2601,8 @@ Public Class Backgrounds
             Case 166
                 Dim pth As String = "C:\VSMBX\graphics\background\background-166.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-166m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2616,7 +2616,7 @@ Public Class Backgrounds
             Case 167
                 Dim pth As String = "C:\VSMBX\graphics\background\background-167.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2631,8 +2631,8 @@ Public Class Backgrounds
                 BGOH = 120
                 Animated = True
                 TotalFrames = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2646,8 +2646,8 @@ Public Class Backgrounds
             Case 169
                 Dim pth As String = "C:\VSMBX\graphics\background\background-35.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-35m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2661,7 +2661,7 @@ Public Class Backgrounds
             Case 170
                 Dim pth As String = "C:\VSMBX\graphics\background\background-122.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2669,8 +2669,8 @@ Public Class Backgrounds
             Case 171
                 Dim pth As String = "C:\VSMBX\graphics\background\background-121.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-121m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2685,7 +2685,7 @@ Public Class Backgrounds
             Case 172
                 Dim pth As String = "C:\VSMBX\graphics\background\background-123.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2693,7 +2693,7 @@ Public Class Backgrounds
             Case 173
                 Dim pth As String = "C:\VSMBX\graphics\background\background-119.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2701,7 +2701,7 @@ Public Class Backgrounds
             Case 174
                 Dim pth As String = "C:\VSMBX\graphics\background\background-118.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2712,8 +2712,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-126m.gif"
                 gfxWidth = 64
                 BGOW = 64
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2732,8 +2732,8 @@ Public Class Backgrounds
                 BGOH = 64
                 Animated = True
                 TotalFrames = 2
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2747,7 +2747,7 @@ Public Class Backgrounds
             Case 177
                 Dim pth As String = "C:\VSMBX\graphics\background\background-124.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2755,8 +2755,8 @@ Public Class Backgrounds
             Case 178
                 Dim pth As String = "C:\VSMBX\graphics\background\background-120.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-120m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2770,7 +2770,7 @@ Public Class Backgrounds
             Case 179
                 Dim pth As String = "C:\VSMBX\graphics\background\background-115.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2778,7 +2778,7 @@ Public Class Backgrounds
             Case 180
                 Dim pth As String = "C:\VSMBX\graphics\background\background-116.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2786,7 +2786,7 @@ Public Class Backgrounds
             Case 181
                 Dim pth As String = "C:\VSMBX\graphics\background\background-117.gif"
 
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 bgoa = New Bitmap(img)
                 data.Close()
@@ -2794,8 +2794,8 @@ Public Class Backgrounds
             Case 182
                 Dim pth As String = "C:\VSMBX\graphics\background\background-153.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-153m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2812,8 +2812,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-155m.gif"
                 gfxHeight = 48
                 BGOH = 48
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2829,8 +2829,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-154m.gif"
                 gfxHeight = 48
                 BGOH = 48
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2844,8 +2844,8 @@ Public Class Backgrounds
             Case 185
                 Dim pth As String = "C:\VSMBX\graphics\background\background-151.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-151m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2861,8 +2861,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-156m.gif"
                 gfxHeight = 48
                 BGOH = 48
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2878,8 +2878,8 @@ Public Class Backgrounds
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-157m.gif"
                 gfxHeight = 48
                 BGOH = 48
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)
@@ -2895,8 +2895,8 @@ Public Class Backgrounds
             Case 188
                 Dim pth As String = "C:\VSMBX\graphics\background\background-152.gif"
                 Dim pth2 As String = "C:\VSMBX\graphics\background\background-152m.gif"
-                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open)
-                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open)
+                Dim data As IO.FileStream = New IO.FileStream(pth, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim data2 As IO.FileStream = New IO.FileStream(pth2, IO.FileMode.Open, IO.FileAccess.Read)
                 Dim img As Image = Image.FromStream(data)
                 Dim img2 As Image = Image.FromStream(data2)
                 bgoa = New Bitmap(img)

@@ -2924,8 +2924,7 @@ Public Class Backgrounds
             ' transparent), whatever BGOW and BGOH were set to. A TextureBrush tiles its image by
             ' default, so filling a 64 by 96 area with it repeats the blank tile 2 across and 3
             ' down.
-            Dim nulpth As New Bitmap(32, 32)
-            Form2.TBm = New TextureBrush(nulpth)
+            Form2.TBm = New TextureBrush(New Bitmap(32, 32))
             ' If bgoa is also Nothing, this call throws from inside the Catch and the exception
             ' leaves GetBGO. That only happens when SelectedBGO matched no Case.
             Form2.TB = New TextureBrush(bgoa)

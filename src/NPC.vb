@@ -1808,8 +1808,7 @@ Public Class NPC
             Form2.TB = New TextureBrush(bmp)
         Catch ex As Exception
             ' The fallback mask is a blank 32x32 bitmap, whatever the character's size.
-            Dim M As New Bitmap(32, 32)
-            Form2.TBm = New TextureBrush(M)
+            Form2.TBm = New TextureBrush(New Bitmap(32, 32))
             ' Rebuilt here because the exception may have come from the mask brush, before TB was
             ' assigned. If bmp itself cannot make a brush, this line throws out of the Catch.
             Form2.TB = New TextureBrush(bmp)

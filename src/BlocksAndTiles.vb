@@ -78,13 +78,12 @@ Partial Public Class BlocksAndTiles
         For K As Integer = 1 To 359
             Dim found() As Control = Me.Controls.Find("Button" & (K + 342), True)
             If found.Length = 0 Then Continue For
-            Dim data As IO.FileStream = New IO.FileStream("C:\VSMBX\graphics\block\block-" & K & ".gif", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim img As Image = Image.FromStream(data)
-            Dim blk As New Bitmap(img)
-            blk.MakeTransparent(Color.Black)
-            data.Close()
-            data.Dispose()
-            CType(found(0), Button).Image = blk
+            Using data As New IO.FileStream("C:\VSMBX\graphics\block\block-" & K & ".gif", IO.FileMode.Open, IO.FileAccess.Read),
+                  img As Image = Image.FromStream(data)
+                Dim blk As New Bitmap(img)
+                blk.MakeTransparent(Color.Black)
+                CType(found(0), Button).Image = blk
+            End Using
         Next
     End Sub
 
